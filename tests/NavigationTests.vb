@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' Every navigation job of Form1, through wWeb with the engine stand-in and the site stand-in.
 ''' </summary>

@@ -1,7 +1,3 @@
-Imports System.Net
-Imports System.Net.Sockets
-Imports System.Threading
-
 ''' <summary>
 ''' Starts the site stand-in and points the browser engine stand-in at it, as the start script
 ''' does, before any test runs the program.

@@ -2,15 +2,6 @@
 ' when MONO_BROWSER_ENGINE=webkit. It fetches each address over HTTP with WebClient, keeps the history
 ' of the pages loaded and answers the address and title of the page shown; of the engine's members,
 ' only those that Mono's WebBrowser calls do anything.
-Imports System.Net
-Imports System.Runtime.Remoting
-Imports System.Runtime.Remoting.Activation
-Imports System.Runtime.Remoting.Messaging
-Imports System.Runtime.Remoting.Proxies
-Imports System.Runtime.Remoting.Services
-Imports System.Text.RegularExpressions
-Imports Mono.WebBrowser
-Imports Mono.WebBrowser.DOM
 
 Namespace Mono.WebKit
 

@@ -1,7 +1,6 @@
 ' Stand-in for the games site and every other site that brilador opens, none of which this machine
 ' can reach: a small HTTP server that the browser engine reaches through http_proxy. It answers any
 ' address with a page built from that address; no page is stored.
-Imports System.Net
 
 Public Module Site
 
