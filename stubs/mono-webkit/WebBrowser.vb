@@ -55,9 +55,10 @@ Namespace Mono.WebKit
                 Return EnterpriseServicesHelper.CreateConstructionReturnMessage(CType(msg, IConstructionCallMessage), CType(GetTransparentProxy(), MarshalByRefObject))
             End If
             Dim called As IMethodCallMessage = CType(msg, IMethodCallMessage)
+            Dim name As String = called.MethodName
             Dim args As Object() = called.Args
             Dim answer As Object = Nothing
-            Select Case called.MethodName
+            Select Case name
                 Case "Load"
                     ' Mono's WebBrowser answers DocumentTitle only once its Document has been read.
                     ' Reading it first on DocumentCompleted, before the handlers that the program adds
@@ -75,27 +76,25 @@ Namespace Mono.WebKit
                     answer = title
                 Case "Go"
                     If TypeOf args(0) Is String Then Fetch(CStr(args(0)), -1)
-                Case "Back"
+                Case "Back", "get_CanGoBack"
                     answer = current > 0
-                    If current > 0 Then Fetch(pages(current - 1), current - 1)
-                Case "Forward"
+                    If name = "Back" AndAlso current > 0 Then Fetch(pages(current - 1), current - 1)
+                Case "Forward", "get_CanGoForward"
                     answer = current < pages.Count - 1
-                    If current < pages.Count - 1 Then Fetch(pages(current + 1), current + 1)
-                Case "get_CanGoBack"
-                    answer = current > 0
-                Case "get_CanGoForward"
-                    answer = current < pages.Count - 1
+                    If name = "Forward" AndAlso current < pages.Count - 1 Then Fetch(pages(current + 1), current + 1)
                 Case "Reload"
                     If current >= 0 Then Fetch(pages(current), current)
                 Case "Stop", "Shutdown"
                     Cancel()
                 Case Else
-                    If called.MethodName.StartsWith("add_") Then
-                        handlers(called.MethodName.Substring(4)) = [Delegate].Combine(Handler(called.MethodName.Substring(4)), CType(args(0), [Delegate]))
-                    ElseIf called.MethodName.StartsWith("remove_") Then
-                        handlers(called.MethodName.Substring(7)) = [Delegate].Remove(Handler(called.MethodName.Substring(7)), CType(args(0), [Delegate]))
-                    ElseIf CType(called.MethodBase, Reflection.MethodInfo).ReturnType IsNot GetType(System.Void) AndAlso CType(called.MethodBase, Reflection.MethodInfo).ReturnType.IsValueType Then
-                        answer = Activator.CreateInstance(CType(called.MethodBase, Reflection.MethodInfo).ReturnType)
+                    Dim returns As Type = CType(called.MethodBase, Reflection.MethodInfo).ReturnType
+                    If name.StartsWith("add_") Then
+                        handlers(name.Substring(4)) = [Delegate].Combine(Handler(name.Substring(4)), CType(args(0), [Delegate]))
+                    ElseIf name.StartsWith("remove_") Then
+                        handlers(name.Substring(7)) = [Delegate].Remove(Handler(name.Substring(7)), CType(args(0), [Delegate]))
+                    ElseIf returns.IsValueType AndAlso returns IsNot GetType(System.Void) Then
+                        ' A member that does nothing here answers its type's default.
+                        answer = Activator.CreateInstance(returns)
                     End If
             End Select
             Return New ReturnMessage(answer, Nothing, 0, called.LogicalCallContext, called)
