@@ -149,56 +149,55 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' The Handles clause, not the method name, binds this to the Art theme item. The theme menu
-    ''' changes only the middle segment, for example all-shows/art/all-ages.
+    ''' The theme menu changes only the middle segment, for example all-shows/art/all-ages.
     ''' </summary>
-    Private Sub BarneyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Art.Click
+    Private Sub Art_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Art.Click
         Me.wWeb.Navigate("http://www.nickjr.com/games/all-shows/art/all-ages/index.jhtml")
         Me.cboURL.Text = Me.wWeb.Url.ToString
     End Sub
 
-    Private Sub BerenstainBearsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DressUp.Click
+    Private Sub DressUp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DressUp.Click
         Me.wWeb.Navigate("http://www.nickjr.com/games/all-shows/online-dress-up-games/all-ages/index.jhtml")
         Me.cboURL.Text = Me.wWeb.Url.ToString
     End Sub
 
-    Private Sub CaillouToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LettersandSpelling.Click
+    Private Sub LettersandSpelling_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LettersandSpelling.Click
         Me.wWeb.Navigate("http://www.nickjr.com/games/all-shows/letters-spelling-games/all-ages/index.jhtml")
         Me.cboURL.Text = Me.wWeb.Url.ToString
     End Sub
 
-    Private Sub CliffordtheBigRedDogToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MatchingandSorting.Click
+    Private Sub MatchingandSorting_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MatchingandSorting.Click
         Me.wWeb.Navigate("http://www.nickjr.com/games/all-shows/matching-sorting/all-ages/index.jhtml")
         Me.cboURL.Text = Me.wWeb.Url.ToString
     End Sub
 
-    Private Sub CuriousGeorgeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MusicandMoves.Click
+    Private Sub MusicandMoves_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MusicandMoves.Click
         Me.wWeb.Navigate("http://www.nickjr.com/games/all-shows/music-moves/all-ages/index.jhtml")
         Me.cboURL.Text = Me.wWeb.Url.ToString
     End Sub
 
-    Private Sub DragonTalesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumbersandShapes.Click
+    Private Sub NumbersandShapes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumbersandShapes.Click
         Me.wWeb.Navigate("http://www.nickjr.com/games/all-shows/numbers-shapes/all-ages/index.jhtml")
         Me.cboURL.Text = Me.wWeb.Url.ToString
     End Sub
 
-    Private Sub JayJaytheJetPlaneToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Puzzles.Click
+    Private Sub Puzzles_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Puzzles.Click
         Me.wWeb.Navigate("http://www.nickjr.com/games/all-shows/puzzle-games/all-ages/index.jhtml")
         Me.cboURL.Text = Me.wWeb.Url.ToString
     End Sub
 
-    Private Sub MakeWayForNoddyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Sports.Click
+    Private Sub Sports_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Sports.Click
         Me.wWeb.Navigate("http://www.nickjr.com/games/all-shows/sports-games/all-ages/index.jhtml")
         Me.cboURL.Text = Me.wWeb.Url.ToString
     End Sub
 
 
-    Private Sub SagwaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Stories.Click
+    Private Sub Stories_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Stories.Click
         Me.wWeb.Navigate("http://www.nickjr.com/games/all-shows/online-stories/all-ages/index.jhtml")
         Me.cboURL.Text = Me.wWeb.Url.ToString
     End Sub
 
-    Private Sub SesameStreetToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Premium.Click
+    Private Sub Premium_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Premium.Click
         Me.wWeb.Navigate("http://www.nickjr.com/games/all-shows/premium-games/all-ages/index.jhtml")
         Me.cboURL.Text = Me.wWeb.Url.ToString
     End Sub
@@ -208,12 +207,12 @@ Public Class Form1
         Me.cboURL.Text = Me.wWeb.Url.ToString
     End Sub
 
-    Private Sub KidsConnectToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Arcade.Click
+    Private Sub Arcade_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Arcade.Click
         Me.wWeb.Navigate("http://www.nickjr.com/games/all-shows/arcade-style/all-ages/index.jhtml")
         Me.cboURL.Text = Me.wWeb.Url.ToString
     End Sub
 
-    Private Sub YEncyclopediaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Adventure.Click
+    Private Sub Adventure_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Adventure.Click
         Me.wWeb.Navigate("http://www.nickjr.com/games/all-shows/adventure/all-ages/index.jhtml")
         Me.cboURL.Text = Me.wWeb.Url.ToString
 
