@@ -27,9 +27,9 @@ Partial Class Form1
         Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.AboutKidsMivoBexWikiversityBrowserToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.AboutKidsMivoBexNickJrBrowserToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.KidsMivoBexWebsiteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.MoreEncyclopediasToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ThemesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.Adventure = New System.Windows.Forms.ToolStripMenuItem
         Me.Arcade = New System.Windows.Forms.ToolStripMenuItem
         Me.Art = New System.Windows.Forms.ToolStripMenuItem
@@ -73,7 +73,7 @@ Partial Class Form1
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.HelpToolStripMenuItem, Me.MoreEncyclopediasToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.HelpToolStripMenuItem, Me.ThemesToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(967, 24)
@@ -96,17 +96,17 @@ Partial Class Form1
         '
         'HelpToolStripMenuItem
         '
-        Me.HelpToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AboutKidsMivoBexWikiversityBrowserToolStripMenuItem, Me.KidsMivoBexWebsiteToolStripMenuItem})
+        Me.HelpToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AboutKidsMivoBexNickJrBrowserToolStripMenuItem, Me.KidsMivoBexWebsiteToolStripMenuItem})
         Me.HelpToolStripMenuItem.Font = New System.Drawing.Font("Comic Sans MS", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.HelpToolStripMenuItem.Name = "HelpToolStripMenuItem"
         Me.HelpToolStripMenuItem.Size = New System.Drawing.Size(42, 20)
         Me.HelpToolStripMenuItem.Text = "&Help"
         '
-        'AboutKidsMivoBexWikiversityBrowserToolStripMenuItem
+        'AboutKidsMivoBexNickJrBrowserToolStripMenuItem
         '
-        Me.AboutKidsMivoBexWikiversityBrowserToolStripMenuItem.Name = "AboutKidsMivoBexWikiversityBrowserToolStripMenuItem"
-        Me.AboutKidsMivoBexWikiversityBrowserToolStripMenuItem.Size = New System.Drawing.Size(266, 22)
-        Me.AboutKidsMivoBexWikiversityBrowserToolStripMenuItem.Text = "About Kids MivoBex Nick Jr Browser"
+        Me.AboutKidsMivoBexNickJrBrowserToolStripMenuItem.Name = "AboutKidsMivoBexNickJrBrowserToolStripMenuItem"
+        Me.AboutKidsMivoBexNickJrBrowserToolStripMenuItem.Size = New System.Drawing.Size(266, 22)
+        Me.AboutKidsMivoBexNickJrBrowserToolStripMenuItem.Text = "About Kids MivoBex Nick Jr Browser"
         '
         'KidsMivoBexWebsiteToolStripMenuItem
         '
@@ -114,13 +114,13 @@ Partial Class Form1
         Me.KidsMivoBexWebsiteToolStripMenuItem.Size = New System.Drawing.Size(266, 22)
         Me.KidsMivoBexWebsiteToolStripMenuItem.Text = "&Kids MivoBex Website"
         '
-        'MoreEncyclopediasToolStripMenuItem
+        'ThemesToolStripMenuItem
         '
-        Me.MoreEncyclopediasToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Adventure, Me.Arcade, Me.Art, Me.DressUp, Me.LettersandSpelling, Me.MatchingandSorting, Me.MusicandMoves, Me.NumbersandShapes, Me.Puzzles, Me.Sports, Me.Stories, Me.Premium})
-        Me.MoreEncyclopediasToolStripMenuItem.Font = New System.Drawing.Font("Comic Sans MS", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MoreEncyclopediasToolStripMenuItem.Name = "MoreEncyclopediasToolStripMenuItem"
-        Me.MoreEncyclopediasToolStripMenuItem.Size = New System.Drawing.Size(57, 20)
-        Me.MoreEncyclopediasToolStripMenuItem.Text = "&Themes"
+        Me.ThemesToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Adventure, Me.Arcade, Me.Art, Me.DressUp, Me.LettersandSpelling, Me.MatchingandSorting, Me.MusicandMoves, Me.NumbersandShapes, Me.Puzzles, Me.Sports, Me.Stories, Me.Premium})
+        Me.ThemesToolStripMenuItem.Font = New System.Drawing.Font("Comic Sans MS", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ThemesToolStripMenuItem.Name = "ThemesToolStripMenuItem"
+        Me.ThemesToolStripMenuItem.Size = New System.Drawing.Size(57, 20)
+        Me.ThemesToolStripMenuItem.Text = "&Themes"
         '
         'Adventure
         '
@@ -494,7 +494,7 @@ Partial Class Form1
     Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents AboutKidsMivoBexWikiversityBrowserToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AboutKidsMivoBexNickJrBrowserToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents KidsMivoBexWebsiteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents wWeb As System.Windows.Forms.WebBrowser
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
@@ -520,7 +520,7 @@ Partial Class Form1
     Friend WithEvents btnDoraTheExplorer As System.Windows.Forms.Button
     Friend WithEvents btnBluesClues As System.Windows.Forms.Button
     Friend WithEvents btnBackyardigans As System.Windows.Forms.Button
-    Friend WithEvents MoreEncyclopediasToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ThemesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Adventure As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Arcade As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Art As System.Windows.Forms.ToolStripMenuItem

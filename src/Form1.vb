@@ -132,7 +132,7 @@ Public Class Form1
         Me.cboURL.Text = Me.wWeb.Url.ToString
     End Sub
 
-    Private Sub AboutKidsMivoBexWikiversityBrowserToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutKidsMivoBexWikiversityBrowserToolStripMenuItem.Click
+    Private Sub AboutKidsMivoBexNickJrBrowserToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutKidsMivoBexNickJrBrowserToolStripMenuItem.Click
         ' Show opens the about box modelessly, so the browser stays usable while it is open.
         AboutBox1.Show()
     End Sub

@@ -75,7 +75,7 @@ Public Class ProgramTests
                        Assert.True(main.Visible)
                        Assert.Same(main.MenuStrip1, main.MainMenuStrip)
                        Assert.Equal(New String() {"&File", "&Help", "&Themes"}, main.MenuStrip1.Items.Cast(Of ToolStripItem).Select(Function(i) i.Text).ToArray())
-                       Assert.Equal(12, main.MoreEncyclopediasToolStripMenuItem.DropDownItems.Count)
+                       Assert.Equal(12, main.ThemesToolStripMenuItem.DropDownItems.Count)
                        Assert.Equal(11, main.GroupBox2.Controls.Count)
                        Assert.NotNull(main.btnBackyardigans.Image)
                        Assert.NotNull(main.Icon)
@@ -88,7 +88,7 @@ Public Class ProgramTests
     <Fact>
     Public Sub AboutOpensModelesslyAndOkClosesIt()
         RunProgram(Sub(main)
-                       main.AboutKidsMivoBexWikiversityBrowserToolStripMenuItem.PerformClick()
+                       main.AboutKidsMivoBexNickJrBrowserToolStripMenuItem.PerformClick()
                        Dim about As AboutBox1 = Application.OpenForms.OfType(Of AboutBox1).Single()
                        Assert.True(about.Visible)
                        Assert.Equal("brilador", about.lblProductName.Text)
