@@ -49,7 +49,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub wweb_ProgressChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserProgressChangedEventArgs) Handles wWeb.ProgressChanged
+    Private Sub wWeb_ProgressChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserProgressChangedEventArgs) Handles wWeb.ProgressChanged
         ' Maximum is set before Value so the range check below compares against this page's total.
         ' Both values arrive as Long, and Convert.ToInt32 throws if one exceeds the Int32 range.
         Me.ProgressBar1.Maximum = Convert.ToInt32(e.MaximumProgress)
@@ -138,7 +138,7 @@ Public Class Form1
     End Sub
 
     Private Sub cboURL_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cboURL.KeyDown
-        If e.KeyCode = Keys.[Enter] Then
+        If e.KeyCode = Keys.Enter Then
             Me.wWeb.Navigate(Me.cboURL.Text)
         End If
     End Sub
